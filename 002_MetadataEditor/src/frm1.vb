@@ -278,7 +278,6 @@ Public Class frm1
                 Color.FromArgb(255, 250, 250, 248), Color.FromArgb(255, 216, 228, 248), Drawing2D.LinearGradientMode.ForwardDiagonal)
             grx.FillRectangle(br, grx.VisibleClipBounds)
             br.Dispose()
-            grx.Dispose()
         Catch ex As Exception
 
         End Try
