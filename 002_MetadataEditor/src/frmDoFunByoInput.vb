@@ -71,7 +71,6 @@ Public Class frmDoFunByoInput
             ' repainted pieces keep one continuous gradient.
             g.FillRectangle(gb, g.VisibleClipBounds)
             gb.Dispose()
-            g.Dispose()
         Catch ex As Exception
         End Try
 

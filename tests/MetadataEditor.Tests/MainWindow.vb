@@ -46,3 +46,39 @@ Public Class MainWindow
         Form.Dispose()
     End Sub
 End Class
+
+''' <summary>
+''' Answers the modal dialogs that open while it lives: each one is handed to the action, which
+''' fills it, then the button with the given result is pressed. The texts of what was shown are kept.
+''' </summary>
+Public Class DialogDriver
+    Implements IDisposable
+
+    Private WithEvents _timer As New Timer With {.Interval = 50}
+    Private ReadOnly _result As DialogResult
+    Private ReadOnly _fill As Action(Of Form)
+    Public ReadOnly Shown As New List(Of String)
+
+    Public Sub New(ByVal result As DialogResult, Optional ByVal fill As Action(Of Form) = Nothing)
+        _result = result
+        _fill = fill
+        _timer.Start()
+    End Sub
+
+    Public Shared Function AllControls(ByVal c As Control) As IEnumerable(Of Control)
+        Return c.Controls.Cast(Of Control).SelectMany(Function(x) {x}.Concat(AllControls(x)))
+    End Function
+
+    Private Sub Answer(sender As Object, e As EventArgs) Handles _timer.Tick
+        For Each dialog In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Modal AndAlso x.Visible).ToList()
+            Shown.Add(dialog.Text & ":" & String.Join(" ", AllControls(dialog).Select(Function(x) x.Text)))
+            If _fill IsNot Nothing Then _fill(dialog)
+            Dim button = AllControls(dialog).OfType(Of Button).FirstOrDefault(Function(x) x.DialogResult = _result AndAlso x.Visible)
+            If button IsNot Nothing Then button.PerformClick() Else dialog.DialogResult = _result
+        Next
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        _timer.Dispose()
+    End Sub
+End Class
