@@ -156,4 +156,81 @@ Public Class DetailedModeTests
             Assert.Equal("", schemaCheck.ResultString)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub SpecialFieldsFollowTheirSources()
+        Using window As New MainWindow
+            Dim doc = window.Document
+            Dim simple = CType(window.Panels.DefaultPanel, uc簡易)
+            Assert.False(simple.UcSelect2.AddPropInput)
+            Using driver As New DialogDriver(DialogResult.OK, Sub(dialog)
+                                                                  Dim dms = CType(dialog, frmDoFunByoInput)
+                                                                  dms.UcDoFunByoE.txtDo.Text = "140" : dms.UcDoFunByoE.txtFun.Text = "30"
+                                                                  dms.UcDoFunByoW.txtDo.Text = "139"
+                                                                  dms.UcDoFunByoN.txtDo.Text = "36" : dms.UcDoFunByoN.txtFun.Text = "15"
+                                                                  dms.UcDoFunByoS.txtDo.Text = "35"
+                                                              End Sub)
+                simple.btnDoFunByo.PerformClick()
+            End Using
+            Dim box = "MD_Metadata/identificationInfo/MD_DataIdentification/extent/geographicElement/EX_GeographicBoundingBox/"
+            Assert.Equal("140.5", MainWindow.Value(doc, box & "eastBoundLongitude"))
+            Assert.Equal("139", MainWindow.Value(doc, box & "westBoundLongitude"))
+            Assert.Equal("36.25", MainWindow.Value(doc, box & "northBoundLatitude"))
+            Assert.Equal("35", MainWindow.Value(doc, box & "southBoundLatitude"))
+            Assert.False(simple.UcSelectIdoKeido.AddPropInput)
+            Fill(simple.UcIkeidoZahyo, "")
+            Assert.True(simple.UcSelectIdoKeido.AddPropInput)
+            Assert.True(simple.UcSelect2.AddPropInput)
+
+            EnterDetailedMode(window)
+            Dim extent = CType(window.Panels.Panels("データの整備範囲_整備範囲の緯度経度"), ucデータの整備範囲_整備範囲の緯度経度)
+            Dim second = extent.Ucデータの整備範囲_整備範囲の緯度経度_パネル2
+            second.ucTitle1.cmbCombo.SelectedIndex = 0
+            Assert.Equal("2011-10-21", MainWindow.Value(doc, "MD_Metadata/identificationInfo/MD_DataIdentification/extent/geographicElement[2]/EX_BoundingPolygon/extentReferenceSystem/authority/date/date"))
+            Assert.Equal("003", MainWindow.Value(doc, "MD_Metadata/identificationInfo/MD_DataIdentification/extent/geographicElement[2]/EX_BoundingPolygon/extentReferenceSystem/authority/date/dateType"))
+            Assert.Equal("", MainWindow.Value(doc, "MD_Metadata/identificationInfo/MD_DataIdentification/extent/geographicElement[1]/EX_BoundingPolygon/extentReferenceSystem/authority/date/date"))
+
+            window.Form.tvNodes.SelectedNode = Node(window, "データの整備範囲_整備範囲の緯度経度")
+            extent.TabControl1.SelectedIndex = 1
+            second.tsb市町村.Checked = True
+            Dim city = second.UcCity1
+            city.btnShow.PerformClick()
+            Dim picker = CType(GetType(ucCity).GetField("_frmCity", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(city), frmCitySelect)
+            Assert.True(picker.Visible)
+            picker.cmbPref.SelectedItem = "茨城県"
+            picker.cmbCity.SelectedItem = "つくば市"
+            picker.btnOK.PerformClick()
+            Assert.Equal("茨城県つくば市", MainWindow.Value(doc, "MD_Metadata/identificationInfo/MD_DataIdentification/extent/geographicElement[2]/EX_GeographicDescription/geographicIdentifier/code"))
+
+            Dim keywords = CType(window.Panels.Panels("データの概要_記述的キーワード"), uc概要_記述的キーワード).Uc概要_記述的キーワード_パネル2
+            Fill(keywords.ucKeyWord, "鍵")
+            Dim secondKeywords = doc.xmlDoc.SelectNodes(doc.getTagWithPrefix("MD_Metadata/identificationInfo/MD_DataIdentification/descriptiveKeywords"), doc.namespaceManager)(1)
+            Assert.Equal({"鍵a", "鍵b"}, secondKeywords.SelectNodes("*/text()").Cast(Of XmlNode).Select(Function(x) x.Value).Where(Function(x) x <> "").ToArray())
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub UndoAndRedoAFieldEdit()
+        Using window As New MainWindow
+            Dim frm = window.Form
+            Dim title = CType(window.Panels.DefaultPanel, uc簡易).ucTxtTitle
+            Dim record = title.recordClass
+            record.setStartValue(title)
+            title.txtText.Text = "第一版"
+            record.setEndValue(title)
+            Assert.True(frm.tsbUndo.Enabled)
+            Assert.False(frm.tsbRedo.Enabled)
+
+            frm.tsbUndo.PerformClick()
+            Dim path = "MD_Metadata/identificationInfo/MD_DataIdentification/citation/title"
+            Assert.Equal("", MainWindow.Value(window.Document, path))
+            Assert.False(frm.tsbUndo.Enabled)
+            Assert.True(frm.tsbRedo.Enabled)
+
+            frm.tsbRedo.PerformClick()
+            Assert.Equal("第一版", MainWindow.Value(window.Document, path))
+            Assert.True(frm.tsbUndo.Enabled)
+            Assert.False(frm.tsbRedo.Enabled)
+        End Using
+    End Sub
 End Class
