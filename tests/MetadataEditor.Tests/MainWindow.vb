@@ -48,8 +48,9 @@ Public Class MainWindow
 End Class
 
 ''' <summary>
-''' Answers the modal dialogs that open while it lives: each one is handed to the action, which
-''' fills it, then the button with the given result is pressed. The texts of what was shown are kept.
+''' Answers the modal dialogs that open while it lives: a file dialog gets the file name and file
+''' type and is confirmed; any other dialog is handed to the action, which may fill it, then the
+''' button with the given result is pressed. The texts of what was shown are kept.
 ''' </summary>
 Public Class DialogDriver
     Implements IDisposable
@@ -57,6 +58,8 @@ Public Class DialogDriver
     Private WithEvents _timer As New Timer With {.Interval = 50}
     Private ReadOnly _result As DialogResult
     Private ReadOnly _fill As Action(Of Form)
+    Public Property FileName As String
+    Public Property FilterIndex As Integer = 1
     Public ReadOnly Shown As New List(Of String)
 
     Public Sub New(ByVal result As DialogResult, Optional ByVal fill As Action(Of Form) = Nothing)
@@ -71,9 +74,18 @@ Public Class DialogDriver
 
     Private Sub Answer(sender As Object, e As EventArgs) Handles _timer.Tick
         For Each dialog In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Modal AndAlso x.Visible).ToList()
-            Shown.Add(dialog.Text & ":" & String.Join(" ", AllControls(dialog).Select(Function(x) x.Text)))
+            Dim controls = AllControls(dialog).ToList()
+            Shown.Add(dialog.Text & ":" & String.Join(" ", controls.Select(Function(x) x.Text)))
+            Dim confirm = controls.OfType(Of Button).FirstOrDefault(Function(x) x.Text = "Save" OrElse x.Text = "Open")
+            If confirm IsNot Nothing Then
+                Dim boxes = controls.OfType(Of ComboBox).Where(Function(x) x.GetType() Is GetType(ComboBox)).ToList()
+                boxes(0).SelectedIndex = FilterIndex - 1
+                boxes(1).Text = FileName
+                confirm.PerformClick()
+                Continue For
+            End If
             If _fill IsNot Nothing Then _fill(dialog)
-            Dim button = AllControls(dialog).OfType(Of Button).FirstOrDefault(Function(x) x.DialogResult = _result AndAlso x.Visible)
+            Dim button = controls.OfType(Of Button).FirstOrDefault(Function(x) x.DialogResult = _result AndAlso x.Visible)
             If button IsNot Nothing Then button.PerformClick() Else dialog.DialogResult = _result
         Next
     End Sub
