@@ -1,6 +1,5 @@
 Imports System.IO
 Imports System.Text
-Imports Microsoft.VisualBasic.FileIO
 
 ''' <summary>
 ''' JMP 2.0 as CSV: a header line, then one row a value with the element's path from MD_Metadata
@@ -93,17 +92,6 @@ Public Class clsCSVXML
     End Function
 
     Private Function readRows(ByVal fileName As String) As IList(Of String())
-        Dim rows As IList(Of String()) = New List(Of String())
-        Using parser As New TextFieldParser(fileName, Encoding.UTF8)
-            parser.SetDelimiters(",")
-            parser.HasFieldsEnclosedInQuotes = True
-            parser.TrimWhiteSpace = False
-            parser.ReadLine()
-            While Not parser.EndOfData
-                Dim row = parser.ReadFields()
-                If row.Length >= 3 Then rows.Add(row)
-            End While
-        End Using
-        Return rows
+        Return clsInitializer.readCsvFile(fileName).Where(Function(x) x.Length >= 3).ToList()
     End Function
 End Class

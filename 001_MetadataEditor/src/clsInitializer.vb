@@ -100,8 +100,15 @@ Public Class clsInitializer
     End Function
 
     Private Function readCsv(ByVal fileName As String) As IList(Of String())
+        Return readCsvFile(Path.GetDirectoryName([Assembly].GetExecutingAssembly().Location) & "\" & fileName)
+    End Function
+
+    ''' <summary>
+    ''' The rows after the header line of a UTF-8 CSV file; quoted fields may hold commas, quotes and
+    ''' line breaks.
+    ''' </summary>
+    Friend Shared Function readCsvFile(ByVal filePath As String) As IList(Of String())
         Dim lines As IList(Of String()) = New List(Of String())
-        Dim filePath = Path.GetDirectoryName([Assembly].GetExecutingAssembly().Location) & "\" & fileName
         Using parser As New TextFieldParser(filePath, Encoding.UTF8)
             parser.SetDelimiters(",")
             parser.HasFieldsEnclosedInQuotes = True
