@@ -231,6 +231,16 @@ Public Class DetailedModeTests
             Assert.Equal("第一版", MainWindow.Value(window.Document, path))
             Assert.True(frm.tsbUndo.Enabled)
             Assert.False(frm.tsbRedo.Enabled)
+
+            EnterDetailedMode(window)
+            Dim purpose = CType(window.Panels.Panels("データの概要_概要"), uc概要_基本情報).UcYoyaku
+            record.setStartValue(purpose)
+            purpose.txtText.Text = "要約"
+            record.setEndValue(purpose)
+            frm.tvNodes.SelectedNode = frm.tvNodes.Nodes("完了")
+            frm.tsbUndo.PerformClick()
+            Assert.Equal("", MainWindow.Value(window.Document, "MD_Metadata/identificationInfo/MD_DataIdentification/abstract"))
+            Assert.Equal("第一版", MainWindow.Value(window.Document, path))
         End Using
     End Sub
 End Class
