@@ -3,8 +3,9 @@ Imports System.Text
 
 ''' <summary>
 ''' JMP 2.0 as CSV: a header line, then one row a value with the element's path from MD_Metadata
-''' (a position after each repeated element, e.g. "MD_Metadata/contact[2]/CI_ResponsibleParty/role"),
-''' the item's Japanese name and the value. Every field is quoted.
+''' (a position after each repeated element, e.g.
+''' "MD_Metadata/identificationInfo/MD_DataIdentification/pointOfContact[2]/role"), the item's
+''' Japanese name and the value. Every field is quoted.
 ''' </summary>
 Public Class clsCSVXML
     Private Const CNST_HEADER As String = """XMLタグ"",""項目名"",""値"""

@@ -8,11 +8,11 @@ Imports Microsoft.VisualBasic.FileIO
 ''' rules beside the assembly. Every file is UTF-8 CSV whose first line is a header.
 ''' </summary>
 Public Class clsInitializer
-    Public Shared ReadOnly CNST_MESSAGE_RULE_FILENAME As String = "MessageRepracingRule.csv"
+    Private Const CNST_MESSAGE_RULE_FILENAME As String = "MessageRepracingRule.csv"
 
     Protected _initDatas As IDictionary(Of String, initData) = New Dictionary(Of String, initData)
-    Protected _messageRules As IList(Of MessageRepracingRule) = New List(Of MessageRepracingRule)
-    Protected _isInitialized As Boolean = False
+    Private _messageRules As IList(Of MessageRepracingRule) = New List(Of MessageRepracingRule)
+    Private _isInitialized As Boolean = False
 
     Public Sub New()
         Try
