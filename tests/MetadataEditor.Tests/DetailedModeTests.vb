@@ -214,10 +214,7 @@ Public Class DetailedModeTests
         Using window As New MainWindow
             Dim frm = window.Form
             Dim title = CType(window.Panels.DefaultPanel, uc簡易).ucTxtTitle
-            Dim record = title.recordClass
-            record.setStartValue(title)
-            title.txtText.Text = "第一版"
-            record.setEndValue(title)
+            MainWindow.Edit(title, "第一版")
             Assert.True(frm.tsbUndo.Enabled)
             Assert.False(frm.tsbRedo.Enabled)
 
@@ -234,9 +231,7 @@ Public Class DetailedModeTests
 
             EnterDetailedMode(window)
             Dim purpose = CType(window.Panels.Panels("データの概要_概要"), uc概要_基本情報).UcYoyaku
-            record.setStartValue(purpose)
-            purpose.txtText.Text = "要約"
-            record.setEndValue(purpose)
+            MainWindow.Edit(purpose, "要約")
             frm.tvNodes.SelectedNode = frm.tvNodes.Nodes("完了")
             frm.tsbUndo.PerformClick()
             Assert.Equal("", MainWindow.Value(window.Document, "MD_Metadata/identificationInfo/MD_DataIdentification/abstract"))

@@ -75,9 +75,7 @@ Public Class FileTests
         Using window As New MainWindow, driver As New DialogDriver(DialogResult.OK) With {.FileName = Path.Combine(folder, "meta")}
             FillSimple(window)
             Dim titleField = CType(window.Panels.DefaultPanel, uc簡易).ucTxtTitle
-            titleField.recordClass.setStartValue(titleField)
-            titleField.txtText.Text = "河川測量（改）"
-            titleField.recordClass.setEndValue(titleField)
+            MainWindow.Edit(titleField, "河川測量（改）")
             Assert.True(window.Form.tsbUndo.Enabled)
 
             window.Form.名前を付けて保存ToolStripMenuItem1.PerformClick()
@@ -216,9 +214,7 @@ Public Class FileTests
     Public Sub ClosingWithUnsavedChangesAsksFirst()
         Using window As New MainWindow
             Dim titleField = CType(window.Panels.DefaultPanel, uc簡易).ucTxtTitle
-            titleField.recordClass.setStartValue(titleField)
-            titleField.txtText.Text = "未保存"
-            titleField.recordClass.setEndValue(titleField)
+            MainWindow.Edit(titleField, "未保存")
             Using driver As New DialogDriver(DialogResult.No)
                 window.Form.閉じるToolStripMenuItem2.PerformClick()
                 Assert.StartsWith("確認:", driver.Shown.Single())

@@ -35,6 +35,13 @@ Public Class MainWindow
         Return If(node Is Nothing, Nothing, node.InnerText)
     End Function
 
+    ''' <summary>Types into a text field between its Enter and Leave, so the edit is recorded for undo.</summary>
+    Public Shared Sub Edit(ByVal field As ucText, ByVal text As String)
+        field.recordClass.setStartValue(field)
+        field.txtText.Text = text
+        field.recordClass.setEndValue(field)
+    End Sub
+
     ''' <summary>Runs a private handler of the main window as its button would.</summary>
     Public Sub Click(ByVal handler As String)
         GetType(frm1).GetMethod(handler, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Form, {Form, EventArgs.Empty})

@@ -43,9 +43,7 @@ Public Class SurveyPrintTests
         Dim folder = FileTests.NewFolder()
         Using window As New MainWindow, driver As New DialogDriver(DialogResult.OK) With {.FileName = WriteSurvey(folder)}
             Dim titleField = CType(window.Panels.DefaultPanel, uc簡易).ucTxtTitle
-            titleField.recordClass.setStartValue(titleField)
-            titleField.txtText.Text = "前の作業"
-            titleField.recordClass.setEndValue(titleField)
+            MainWindow.Edit(titleField, "前の作業")
             DetailedModeTests.EnterDetailedMode(window)
 
             window.Form.測量管理ファイルのインポートToolStripMenuItem.PerformClick()
