@@ -583,17 +583,17 @@ Public Class clsXmlDocment
         ' "004" writes UTF-8 and "023" writes Shift_JIS, both indented; any other code writes no
         ' file. A missing characterSet element throws, which SaveXml turns into False.
         If charNode.InnerText = "004" Then
-            Dim xw As XmlTextWriter = New XmlTextWriter(fileName, System.Text.Encoding.GetEncoding("UTF-8"))
-            '改行とインデントを設定する
-            xw.Formatting = Formatting.Indented
-            xmlDoc.Save(xw)
-            xw.Close()
+            Using xw As XmlTextWriter = New XmlTextWriter(fileName, System.Text.Encoding.GetEncoding("UTF-8"))
+                '改行とインデントを設定する
+                xw.Formatting = Formatting.Indented
+                xmlDoc.Save(xw)
+            End Using
         ElseIf charNode.InnerText = "023" Then
-            Dim xw As XmlTextWriter = New XmlTextWriter(fileName, System.Text.Encoding.GetEncoding("Shift_Jis"))
-            '改行とインデントを設定する
-            xw.Formatting = Formatting.Indented
-            xmlDoc.Save(xw)
-            xw.Close()
+            Using xw As XmlTextWriter = New XmlTextWriter(fileName, System.Text.Encoding.GetEncoding("Shift_Jis"))
+                '改行とインデントを設定する
+                xw.Formatting = Formatting.Indented
+                xmlDoc.Save(xw)
+            End Using
         End If
 
     End Sub

@@ -326,7 +326,7 @@ Public Class ucControlCommon
 
         If _xmlGroupTag <> "" Then
             Dim groupNode As XmlNode = getGrouptTagNode(_xmlGroupTag, _xmlDoc.namespaceManager)
-            ' When the group number has no match, _currentNode keeps its earlier value.
+            ' When the group number has no match, no node is bound.
             If Not groupNode Is Nothing Then
                 ' _XmlTag must begin with the group tag followed by "/". For example, group "a/b"
                 ' and tag "a/b/c" give "c". A tag no longer than the group tag plus one character
@@ -334,6 +334,8 @@ Public Class ucControlCommon
                 Dim subTag As String = _XmlTag.Substring(_xmlGroupTag.Length + 1)
                 Dim searchAllTag As String = "./" & _xmlDoc.getTagWithPrefix(subTag)
                 _currentNode = groupNode.SelectSingleNode(searchAllTag, _xmlDoc.namespaceManager)
+            Else
+                _currentNode = Nothing
             End If
         Else
             If _XmlTag <> "" Then

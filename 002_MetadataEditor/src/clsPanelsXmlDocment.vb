@@ -92,9 +92,9 @@ Public Class clsPanelsXmlDocment
 
             ' FilterIndex is 1-based and follows the Filter order: 1 is XML, 2 is CSV.
             If _sfd.FilterIndex = 1 Then
-                MyBase.SaveXml(_sfd.FileName)
+                Return MyBase.SaveXml(_sfd.FileName)
             ElseIf _sfd.FilterIndex = 2 Then
-                MyBase.ExportCsv(_sfd.FileName)
+                Return MyBase.ExportCsv(_sfd.FileName)
             End If
             Return True
         Else
@@ -126,9 +126,9 @@ Public Class clsPanelsXmlDocment
                 Return False
             End If
             parentForm.Cursor = Cursors.WaitCursor
-            MyBase.SaveXml()
+            Dim _saved As Boolean = MyBase.SaveXml()
             parentForm.Cursor = Cursors.Default
-            Return True
+            Return _saved
         Else
             Return SaveAnyWithDialogWithValidation(parentForm)
         End If

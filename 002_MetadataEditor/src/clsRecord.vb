@@ -7,7 +7,7 @@ Public Class clsRecord
     Private _form As frm1
     Private _valueList As IList(Of clsRecordValueSet) = New List(Of clsRecordValueSet)
     Private _currentValueSet As clsRecordValueSet
-    Private _currentListPoint As Integer
+    Private _currentListPoint As Integer = -1
     ''' <summary>
     ''' True while undo or redo rewrite controls, so calls to setStartValue, SaveValue and
     ''' setEndValue made during that time record nothing.

@@ -160,9 +160,10 @@ Public Class clsDefaultValidater
         For Each ctl As Control In targetControls
             If TypeOf ctl Is ucControlCommon Then
                 ' Visible is False when any ancestor is hidden, so required controls on hidden
-                ' sub-panels are not reported.
+                ' sub-panels are not reported. The key is the position within the whole panel.
                 If Not CType(ctl, ucControlCommon).AddPropInput AndAlso CType(ctl, ucControlCommon).AddPropMustPictureVisible AndAlso ctl.Visible Then
-                    _checkControls.Add(ctl.Location.Y.ToString("00000") & "-" & ctl.Location.X.ToString("00000"), CType(ctl, ucControlCommon))
+                    Dim _location As Point = Me.ucCommon.PointToClient(ctl.PointToScreen(Point.Empty))
+                    _checkControls.Add(_location.Y.ToString("00000") & "-" & _location.X.ToString("00000"), CType(ctl, ucControlCommon))
                 End If
             End If
             CheckInput(ctl.Controls)

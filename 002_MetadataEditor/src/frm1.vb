@@ -260,7 +260,7 @@ Public Class frm1
     Private Sub frm1_FormClosing(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing
         ' hasRecord means there are changes since the last save, new file or load. Answering No
         ' cancels the close.
-        If Me._clsRecord.hasRecord Then
+        If Me._clsRecord IsNot Nothing AndAlso Me._clsRecord.hasRecord Then
             If MessageBox.Show("編集中の内容は保存されていません。終了してよろしいですか？", "確認", MessageBoxButtons.YesNo, MessageBoxIcon.Information) = DialogResult.No Then
                 e.Cancel = True
             End If
@@ -588,14 +588,14 @@ Public Class frm1
 
     ''' <summary>
     ''' While the thumb is dragged, the panel is moved only on multiples of 10 to limit redraws.
-    ''' Other scroll types always move it. The panel's y equals minus the scroll value.
+    ''' Other scroll types always move it. The panel's y equals minus the new scroll value.
     ''' </summary>
     Private Sub VScrollBar1_Scroll(ByVal sender As Object, ByVal e As ScrollEventArgs) Handles VScrollBar1.Scroll
         If e.Type <> ScrollEventType.ThumbTrack Then
-            Me._panels.CurrentPanel.Location = New Point(0, 0 - Me.VScrollBar1.Value)
+            Me._panels.CurrentPanel.Location = New Point(0, 0 - e.NewValue)
         Else
             If e.NewValue Mod 10 = 0 Then
-                Me._panels.CurrentPanel.Location = New Point(0, 0 - Me.VScrollBar1.Value)
+                Me._panels.CurrentPanel.Location = New Point(0, 0 - e.NewValue)
             End If
         End If
     End Sub
@@ -617,9 +617,10 @@ Public Class frm1
     ''' </summary>
     ''' <remarks></remarks>
     Private Sub changeScrollBarVisible()
-        ' Maximum is the overflow height. For example, MinimumSize.Height 900 and pnlPanel 495
-        ' give Maximum 405, LargeChange 81 and SmallChange 40. Equal heights still show the bar
-        ' with Maximum 0 and both changes set to 1. Each call resets the value and the panel
+        ' The overflow height sets the changes, and Maximum is the overflow plus LargeChange - 1,
+        ' so the largest value shows the bottom. For example, MinimumSize.Height 900 and pnlPanel
+        ' 495 give LargeChange 81, SmallChange 40 and Maximum 485. Equal heights still show the
+        ' bar with Maximum 0 and both changes set to 1. Each call resets the value and the panel
         ' position to the top.
         If Me._panels IsNot Nothing AndAlso Me._panels.CurrentPanel IsNot Nothing Then
             'フォルダの高さがスクロールバーがあった場合のパネルの高さより大きい場合、スクロールバーを表示
@@ -636,6 +637,7 @@ Public Class frm1
                 Else
                     Me.VScrollBar1.SmallChange = 1
                 End If
+                Me.VScrollBar1.Maximum += Me.VScrollBar1.LargeChange - 1
                 Me.pnlScrollBar.Width = 18
                 Me._panels.CurrentPanel.Location = New Point(0, 0)
             Else

@@ -84,6 +84,8 @@ Public Class ucCheckedListBox
         Next
         _cloneNode = Nothing
         _parentNode = Nothing
+        _previousNode = Nothing
+        _nextNode = Nothing
 
         If Me.currentNode Is Nothing Then
             _isClear = False
@@ -96,6 +98,11 @@ Public Class ucCheckedListBox
         _parentNode = Me.currentNode.ParentNode
         _previousNode = Me.currentNode.PreviousSibling
         _nextNode = Me.currentNode.NextSibling
+        ' The anchor is the first sibling after every element of this name, as those are removed
+        ' when a check changes.
+        Do While _nextNode IsNot Nothing AndAlso _nextNode.Name = Me.currentNode.Name
+            _nextNode = _nextNode.NextSibling
+        Loop
         Me.AddPropInput = False
         ' Every non-empty sibling with the node's name becomes a check. Items match by prefix, so
         ' the code "001" checks the item "001:Name".
@@ -103,7 +110,7 @@ Public Class ucCheckedListBox
             If _childNode.Name = _cloneNode.Name AndAlso _childNode.InnerText <> "" Then
                 Dim innerText As String = _childNode.InnerText
                 For cnt As Integer = 0 To Me.clbList.Items.Count - 1
-                    If Me.clbList.Items(cnt).ToString().Substring(0, innerText.Length) = innerText Then
+                    If Me.clbList.Items(cnt).ToString().StartsWith(innerText) Then
                         Me.clbList.SetItemChecked(cnt, True)
                         Me.AddPropInput = True
                     End If

@@ -103,16 +103,17 @@ Public Class ucCity
         '値を取得
         'パターンを確認
         Dim index As Integer = -1
-        ' Cuts after the first suffix found, searching 都, 道, 府, 県 in that order, e.g. "東京都千代田区"
-        ' gives "東京都". With no suffix the whole text is returned.
+        ' Cuts after the first suffix found, searching 都, 道, 府, 県 in that order and moving on
+        ' while the text up to it is not a listed prefecture, e.g. "京都府京都市" gives "京都府".
+        ' With no suffix the whole text is returned.
         index = Me.txtText.Text.IndexOf("都")
-        If index = -1 Then
+        If index = -1 OrElse Not _codeList.Any(Function(c) c.code = Me.txtText.Text.Substring(0, index + 1)) Then
             index = Me.txtText.Text.IndexOf("道")
         End If
-        If index = -1 Then
+        If index = -1 OrElse Not _codeList.Any(Function(c) c.code = Me.txtText.Text.Substring(0, index + 1)) Then
             index = Me.txtText.Text.IndexOf("府")
         End If
-        If index = -1 Then
+        If index = -1 OrElse Not _codeList.Any(Function(c) c.code = Me.txtText.Text.Substring(0, index + 1)) Then
             index = Me.txtText.Text.IndexOf("県")
         End If
         If index = -1 Then
@@ -175,10 +176,13 @@ Public Class ucCity
             While curControl IsNot Nothing
                 If TypeOf curControl Is Form Then
                     form = CType(curControl, Form)
+                    ' Handlers from an earlier showing are removed first, so each is attached once.
+                    RemoveHandler CType(curControl, Form).LocationChanged, AddressOf formLocationChanged
                     AddHandler CType(curControl, Form).LocationChanged, AddressOf formLocationChanged
                 End If
                 curControl = curControl.Parent
             End While
+            RemoveHandler Me._frmCity.OnChangeValue, AddressOf cityFormChangeValueEvent
             AddHandler Me._frmCity.OnChangeValue, AddressOf cityFormChangeValueEvent
             setLocation()
             Me._frmCity.setCodeList(_codeList)

@@ -324,7 +324,7 @@ Public Class ucCommon
     End Sub
     ''' <summary>
     ''' Example: "A:B"; title only gives a full-width space followed by the title; bunrui only gives
-    ''' "A". When both are empty the caption keeps its previous text.
+    ''' "A". When both are empty the caption is cleared.
     ''' </summary>
     Private Sub setCaption()
         If _bunrui <> "" And _title <> "" Then
@@ -333,7 +333,7 @@ Public Class ucCommon
             lblCaption.Text = "　" & _title
         ElseIf _bunrui <> "" And _title = "" Then
             lblCaption.Text = _bunrui
-        ElseIf _bunrui <> "" And _title <> "" Then
+        ElseIf _bunrui = "" And _title = "" Then
             lblCaption.Text = ""
         End If
     End Sub

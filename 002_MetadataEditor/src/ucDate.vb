@@ -128,6 +128,8 @@ Public Class ucDate
             If Date.TryParse(CType(originControl, ucDate).getValue, resultDate) Then
                 '値をコントロールに設定する
                 dtpDate.Value = resultDate
+                ' An unchanged picker raises no ValueChanged, so the boxes are filled here too.
+                dtpDate_ValueChanged(dtpDate, EventArgs.Empty)
             Else
                 txtYear.Text = ""
                 txtMonth.Text = ""

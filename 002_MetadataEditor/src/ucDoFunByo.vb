@@ -29,7 +29,7 @@ Public Class ucDoFunByo
     Private _useMinus As Boolean
     Private _min As Double
     Private _max As Double
-    Private _preValue As String
+    Private _preValue As String = ""
     Public Sub Initialize(ByVal doLength As Integer, ByVal useMinus As Boolean, ByVal min As Double, ByVal max As Double, ByVal initVal As String)
         txtDo.MaxLength = doLength
         _useMinus = useMinus
@@ -68,17 +68,19 @@ Public Class ucDoFunByo
                 myDo = myDo + 1
             End If
 
+            ' The sign is put on the text, so an angle above -1 keeps it as "-0".
+            Dim myDoText As String = myDo.ToString
             If isSet Then
-                myDo = myDo * -1
+                myDoText = "-" & myDoText
             End If
 
 
-            If IsOKHani(myDo.ToString, myFun.ToString, myByo.ToString) Then
-                txtDo.Text = myDo.ToString
+            If IsOKHani(myDoText, myFun.ToString, myByo.ToString) Then
+                txtDo.Text = myDoText
                 txtFun.Text = myFun.ToString
                 txtByo.Text = myByo.ToString
                 txtDo.SelectionStart = txtDo.Text.Length
-                _do = Math.Round(GetValue(myDo.ToString, myFun.ToString, myByo.ToString), 8, MidpointRounding.AwayFromZero)
+                _do = Math.Round(GetValue(myDoText, myFun.ToString, myByo.ToString), 8, MidpointRounding.AwayFromZero)
                 RaiseEvent ChangeValue()
             End If
         End If
@@ -124,11 +126,11 @@ Public Class ucDoFunByo
 
         Dim _LatDeg As Double
 
-        ' For negative degrees, minutes and seconds are subtracted so the whole angle stays
-        ' negative.
-        If _do >= 0 Then
+        ' For negative degrees, "-0" included, minutes and seconds are subtracted so the whole
+        ' angle stays negative.
+        If Not DoString.StartsWith("-") Then
             _LatDeg = _do + _fun / 60 + _byo / 3600
-        ElseIf _do < 0 Then
+        Else
             _LatDeg = _do - _fun / 60 - _byo / 3600
         End If
 
@@ -158,9 +160,9 @@ Public Class ucDoFunByo
 
         Dim _LatDeg As Double
 
-        If _do >= 0 Then
+        If Not DoString.StartsWith("-") Then
             _LatDeg = _do + _fun / 60 + _byo / 3600
-        ElseIf _do < 0 Then
+        Else
             _LatDeg = _do - _fun / 60 - _byo / 3600
         End If
 
@@ -252,7 +254,7 @@ Public Class ucDoFunByo
                     txtFun.SelectionStart = txtFun.Text.Length
                 End If
             Else
-                If txtDo.MaxLength - 1 = txtDo.Text.Length Then
+                If txtDo.MaxLength - If(_useMinus, 1, 0) = txtDo.Text.Length Then
                     txtFun.Focus()
                     txtFun.SelectionStart = txtFun.Text.Length
                 End If

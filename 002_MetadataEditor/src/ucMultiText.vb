@@ -95,10 +95,12 @@ Public Class ucMultiText
     End Sub
 
     Public Sub setRowDatasToDataGridView()
-        ' Keys must run from 0 to Count-1, and the grid must have that many rows.
+        ' Keys must run from 0 to Count-1, and the grid must have that many rows. The rows are
+        ' written to the XML too.
         For i As Integer = 0 To _RowDatas.Count - 1
             Me.DataGridView1.Rows(i).Cells(1).Value = _RowDatas(i)
         Next
+        setNodes()
     End Sub
 
     ''' <summary>
@@ -179,8 +181,8 @@ Public Class ucMultiText
             End If
         Next
 
-        ' Only non-empty values are loaded, packed into rows from the top. Empty nodes are
-        ' skipped, and nodes beyond the last row are not shown.
+        ' Node i is loaded into row i, so setNodes writes each row back to its own node. Nodes
+        ' beyond the last row are not shown.
         Dim i2 As Integer = 0
         For Each node In Me._currentNodes
             If node.InnerText <> "" Then
@@ -189,12 +191,12 @@ Public Class ucMultiText
                 Me.DataGridView1.Rows(i2).Cells(1).Value = value
                 Me.AddPropInput = True
                 Me._RowDatas(i2) = value
+            End If
 
-                i2 = i2 + 1
+            i2 = i2 + 1
 
-                If i2 >= Me.DataGridView1.Rows.Count Then
-                    Exit For
-                End If
+            If i2 >= Me.DataGridView1.Rows.Count Then
+                Exit For
             End If
 
         Next
@@ -224,6 +226,8 @@ Public Class ucMultiText
                 ' Example: "a,,b" gives 3 rows: "a", "" and "b".
                 Dim values As String() = AddPropInitializeValue.Split(",")
                 AddPropRowCount = values.GetUpperBound(0) + 1
+                ' Binds a node for each of the new rows.
+                Me.setXMLNode(AddPropXMLDoc)
                 ' The AddPropRowCount setter filled _RowDatas with blanks; they are replaced here
                 ' by the items.
                 _RowDatas.Clear()
@@ -268,6 +272,8 @@ Public Class ucMultiText
         ' Column 0 is read-only, so only the value column opens an editor, and that editor is a
         ' text box.
         _DataGridText = CType(e.Control, TextBox)
+        ' The grid reuses its editing box, so the handler is attached once.
+        RemoveHandler _DataGridText.TextChanged, AddressOf DataGridTextChanged
         AddHandler _DataGridText.TextChanged, AddressOf DataGridTextChanged
     End Sub
 

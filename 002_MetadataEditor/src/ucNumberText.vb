@@ -91,7 +91,10 @@ Public Class ucNumberText
             ' writes the result back to the node, so loading can change the document.
             Me.txtText.Text = currentNode.InnerText
         Else
+            ' Clearing the box must not create the missing node.
+            _isClear = True
             Me.txtText.Text = ""
+            _isClear = False
             Me.AddPropInput = False
         End If
     End Sub

@@ -182,6 +182,8 @@ Public Class ucPolygon
     Private Sub DataGridView1_EditingControlShowing(sender As Object, e As DataGridViewEditingControlShowingEventArgs) Handles DataGridView1.EditingControlShowing
 
         _DataGridText = CType(e.Control, TextBox)
+        ' The grid reuses its editing box, so the handler is attached once.
+        RemoveHandler _DataGridText.TextChanged, AddressOf DataGridTextChanged
         AddHandler _DataGridText.TextChanged, AddressOf DataGridTextChanged
     End Sub
 
@@ -211,6 +213,7 @@ Public Class ucPolygon
             _RowDatasX.Add(i, Convert.ToString(DataGridView1.Rows(i).Cells(CNST_COLNO_X).Value))
             _RowDatasY.Add(i, Convert.ToString(DataGridView1.Rows(i).Cells(CNST_COLNO_Y).Value))
         Next
+        setNodes()
     End Sub
 
     ''' <summary>

@@ -65,12 +65,12 @@ Public Class ucSelect
     ''' コントロールリストのセットアップを行う
     ''' </summary>
     Public Sub setControlList()
-        ' The loop keeps overwriting _panel, so it ends as the outermost ucPanelCommon, and the
+        ' _panel is the nearest ucPanelCommon, the one getUcPanel gives for the candidates. The
         ' search then starts from the topmost ancestor.
         _panel = Nothing
         Dim parentControl As Control = Me
         While parentControl.Parent IsNot Nothing
-            If TypeOf parentControl.Parent Is ucPanelCommon Then
+            If TypeOf parentControl.Parent Is ucPanelCommon AndAlso _panel Is Nothing Then
                 _panel = CType(parentControl.Parent, ucPanelCommon)
             End If
             parentControl = parentControl.Parent

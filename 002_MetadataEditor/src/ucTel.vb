@@ -76,11 +76,10 @@ Public Class ucTel
             ' becomes "12a4", then "12a", then "12". "123456" becomes "12345".
             Do While wText.Length <> 0
                 '数字とハイフンのみ
-                Dim number As Integer
                 Dim isValid As Boolean = False
                 For Each targetText As String In wText.Split("-"c)
 
-                    If Not Integer.TryParse(targetText, number) _
+                    If Not targetText.All(Function(c) "0"c <= c AndAlso c <= "9"c) _
                         And targetText <> "" Then
                         isValid = True
                         Exit For

@@ -73,7 +73,6 @@ Public Class ucお問合せ先_メタデータのお問合せ先_パネル
             Dim brush As LinearGradientBrush = New LinearGradientBrush(DirectCast(sender, GroupBox).ClientRectangle, Color.FromArgb(255, 244, 246, 248), Color.FromArgb(255, 230, 237, 248), LinearGradientMode.Horizontal)
             g.FillRectangle(brush, g.VisibleClipBounds)
             brush.Dispose()
-            g.Dispose()
         End If
     End Sub
 

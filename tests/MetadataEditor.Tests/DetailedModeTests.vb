@@ -163,12 +163,12 @@ Public Class DetailedModeTests
             Dim doc = window.Document
             Dim simple = CType(window.Panels.DefaultPanel, uc簡易)
             Assert.False(simple.UcSelect2.AddPropInput)
+            simple.ucSouth.txtText.Text = "-0.5"
             Using driver As New DialogDriver(DialogResult.OK, Sub(dialog)
                                                                   Dim dms = CType(dialog, frmDoFunByoInput)
                                                                   dms.UcDoFunByoE.txtDo.Text = "140" : dms.UcDoFunByoE.txtFun.Text = "30"
                                                                   dms.UcDoFunByoW.txtDo.Text = "139"
                                                                   dms.UcDoFunByoN.txtDo.Text = "36" : dms.UcDoFunByoN.txtFun.Text = "15"
-                                                                  dms.UcDoFunByoS.txtDo.Text = "35"
                                                               End Sub)
                 simple.btnDoFunByo.PerformClick()
             End Using
@@ -176,7 +176,7 @@ Public Class DetailedModeTests
             Assert.Equal("140.5", MainWindow.Value(doc, box & "eastBoundLongitude"))
             Assert.Equal("139", MainWindow.Value(doc, box & "westBoundLongitude"))
             Assert.Equal("36.25", MainWindow.Value(doc, box & "northBoundLatitude"))
-            Assert.Equal("35", MainWindow.Value(doc, box & "southBoundLatitude"))
+            Assert.Equal("-0.5", MainWindow.Value(doc, box & "southBoundLatitude"))
             Assert.False(simple.UcSelectIdoKeido.AddPropInput)
             Fill(simple.UcIkeidoZahyo, "")
             Assert.True(simple.UcSelectIdoKeido.AddPropInput)
@@ -236,6 +236,17 @@ Public Class DetailedModeTests
             frm.tsbUndo.PerformClick()
             Assert.Equal("", MainWindow.Value(window.Document, "MD_Metadata/identificationInfo/MD_DataIdentification/abstract"))
             Assert.Equal("第一版", MainWindow.Value(window.Document, path))
+
+            Dim record = window.Field(Of clsRecord)("_clsRecord")
+            Dim keywords = CType(window.Panels.Panels("データの概要_記述的キーワード"), uc概要_記述的キーワード).Uc概要_記述的キーワード_パネル1.ucKeyWord
+            frm.tvNodes.SelectedNode = Node(window, "データの概要_記述的キーワード")
+            keywords.DataGridView1.CurrentCell = keywords.DataGridView1.Rows(0).Cells(1)
+            keywords.DataGridView1.BeginEdit(True)
+            keywords.DataGridView1.EditingControl.Text = "鍵"
+            record.setEndValue(keywords)
+            keywords.DataGridView1.EndEdit()
+            frm.tsbUndo.PerformClick()
+            Assert.Equal("", keywords.currentNode.InnerText)
         End Using
     End Sub
 End Class

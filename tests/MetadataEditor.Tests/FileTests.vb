@@ -78,6 +78,12 @@ Public Class FileTests
             MainWindow.Edit(titleField, "河川測量（改）")
             Assert.True(window.Form.tsbUndo.Enabled)
 
+            Directory.CreateDirectory(Path.Combine(folder, "locked.xml"))
+            driver.FileName = Path.Combine(folder, "locked")
+            window.Form.名前を付けて保存ToolStripMenuItem1.PerformClick()
+            Assert.True(window.Form.tsbUndo.Enabled)
+
+            driver.FileName = Path.Combine(folder, "meta")
             window.Form.名前を付けて保存ToolStripMenuItem1.PerformClick()
             Dim saved = Path.Combine(folder, "meta.xml")
             Assert.True(File.Exists(saved))
