@@ -106,14 +106,15 @@ Public Class ucCity
         ' Cuts after the first suffix found, searching 都, 道, 府, 県 in that order and moving on
         ' while the text up to it is not a listed prefecture, e.g. "京都府京都市" gives "京都府".
         ' With no suffix the whole text is returned.
+        Dim isListed As Func(Of Integer, Boolean) = Function(i) _codeList.Any(Function(c) c.code = Me.txtText.Text.Substring(0, i + 1))
         index = Me.txtText.Text.IndexOf("都")
-        If index = -1 OrElse Not _codeList.Any(Function(c) c.code = Me.txtText.Text.Substring(0, index + 1)) Then
+        If index = -1 OrElse Not isListed(index) Then
             index = Me.txtText.Text.IndexOf("道")
         End If
-        If index = -1 OrElse Not _codeList.Any(Function(c) c.code = Me.txtText.Text.Substring(0, index + 1)) Then
+        If index = -1 OrElse Not isListed(index) Then
             index = Me.txtText.Text.IndexOf("府")
         End If
-        If index = -1 OrElse Not _codeList.Any(Function(c) c.code = Me.txtText.Text.Substring(0, index + 1)) Then
+        If index = -1 OrElse Not isListed(index) Then
             index = Me.txtText.Text.IndexOf("県")
         End If
         If index = -1 Then

@@ -234,8 +234,8 @@ Public Class ucMultiText
                 For i As Integer = 0 To values.GetUpperBound(0)
                     _RowDatas.Add(i, values(i))
                 Next
+                ' This also writes the rows to the nodes.
                 Me.setRowDatasToDataGridView()
-                Me.setNodes()
             End If
         End If
     End Sub
