@@ -542,7 +542,7 @@ Public Class frm1
                 Me.pnlPanel.Focus()
             End If
         Catch ex As Exception
-
+            MessageBox.Show(ex.ToString, "エラー", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
         End Try
     End Sub
 

@@ -17,6 +17,7 @@ Public Class frmPrint
      Assembly.GetExecutingAssembly().Location) & "\" & clsXmlDocment.CNST_PRINTXSL_FILENAME
         If Not File.Exists(xslPath) Then
             MessageBox.Show("印刷用テンプレートファイル(print.xsl、code.xsl)ファイルが不正です。", "エラー", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            frmPrnt.Dispose()
             Return
         End If
         ' The browser applies this stylesheet when it loads the saved file.
@@ -38,6 +39,7 @@ Public Class frmPrint
 
         frmPrnt.WebBrowser1.Navigate(tempXmlFile)
         frmPrnt.ShowDialog(parentForm)
+        frmPrnt.Dispose()
 
         ' ShowDialog blocks until the window closes, so the file stays in place while the browser
         ' shows it.

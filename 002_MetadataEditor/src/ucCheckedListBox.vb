@@ -159,6 +159,8 @@ Public Class ucCheckedListBox
             Next
 
             Dim addNode As XmlNode = Nothing
+            ' Each element goes after the one written before it, so they keep the list order.
+            Dim anchorNode As XmlNode = Me._previousNode
 
             Me.AddPropInput = False
             For cnt As Integer = 0 To Me.clbList.Items.Count - 1
@@ -166,7 +168,8 @@ Public Class ucCheckedListBox
                     addNode = cloneNode.Clone()
                     addNode.InnerText = getCodeValue(Me.clbList.Items(cnt).ToString())
                     If Me._previousNode IsNot Nothing Then
-                        Me._parentNode.InsertAfter(addNode, Me._previousNode)
+                        Me._parentNode.InsertAfter(addNode, anchorNode)
+                        anchorNode = addNode
                     ElseIf Me._nextNode IsNot Nothing Then
                         Me._parentNode.InsertBefore(addNode, Me._nextNode)
                     Else

@@ -227,11 +227,8 @@ Public Class ucDoFunByo
             End If
         End If
 
-        ' Saves the text before the key is applied so TextChanged can restore it. Backspace does
-        ' not update it.
-        If e.KeyChar <> vbBack Then
-            _preValue = DirectCast(sender, TextBox).Text
-        End If
+        ' Saves the text before the key is applied so TextChanged can restore it.
+        _preValue = DirectCast(sender, TextBox).Text
     End Sub
     Private Sub txtBox_TextChanged(sender As Object, e As EventArgs) Handles txtDo.TextChanged, txtFun.TextChanged, txtByo.TextChanged
 

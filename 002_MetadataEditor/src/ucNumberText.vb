@@ -175,9 +175,11 @@ Public Class ucNumberText
             tempText = tempText.Substring(0, tempText.Length - 1)
         End While
 
-        txtText.Text = tempText
-        ' Reassigning Text moves the caret to the start; this puts it back at the end.
-        txtText.SelectionStart = tempText.Length
+        ' Reassigning Text moves the caret to the start, so after a trim it is put back at the end.
+        If tempText <> txtText.Text Then
+            txtText.Text = tempText
+            txtText.SelectionStart = tempText.Length
+        End If
         If (currentNode Is Nothing) Then
             ' The node is created on the first change when none is bound.
             createXMLNode()
