@@ -60,7 +60,6 @@ Public Class clsXmlDocment
         Else
             _isInitialized = False
         End If
-        Return
     End Sub
     ''' <summary>
     ''' Because _initFileName equals xmlFileName, loadXml treats this file as the template: there is

@@ -110,14 +110,14 @@ Public Class frmDoFunByoInput
     End Sub
 
     ''' <summary>
-    ''' btnOK stays disabled only while all four boundaries read -9999; any single other value
+    ''' btnOK stays disabled only while all four boundaries read CNST_NG_VALUE; any single other value
     ''' enables it.
     ''' </summary>
     Private Sub ChangeValueEventHanlder()
-        If UcDoFunByoE.D = -9999 AndAlso
-            UcDoFunByoW.D = -9999 AndAlso
-            UcDoFunByoN.D = -9999 AndAlso
-            UcDoFunByoS.D = -9999 Then
+        If UcDoFunByoE.D = ucDoFunByo.CNST_NG_VALUE AndAlso
+            UcDoFunByoW.D = ucDoFunByo.CNST_NG_VALUE AndAlso
+            UcDoFunByoN.D = ucDoFunByo.CNST_NG_VALUE AndAlso
+            UcDoFunByoS.D = ucDoFunByo.CNST_NG_VALUE Then
             btnOK.Enabled = False
         Else
             btnOK.Enabled = True

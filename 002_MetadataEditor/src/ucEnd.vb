@@ -36,15 +36,15 @@ Public Class ucEnd
 
         ' Checks every form panel against the document each time this page is loaded. An empty
         ' ResultString means all entries passed.
-        Dim cls60saleValidater As New clsPanelsValidater
-        cls60saleValidater.formPanels = formPanels
-        cls60saleValidater.xmlDoc = xmlDoc
-        cls60saleValidater.Validate()
+        Dim panelsValidater As New clsPanelsValidater
+        panelsValidater.formPanels = formPanels
+        panelsValidater.xmlDoc = xmlDoc
+        panelsValidater.Validate()
 
-        If cls60saleValidater.ResultString = "" Then
+        If panelsValidater.ResultString = "" Then
             txtResult.Text = "メタデータは正しく入力されています。"
         Else
-            txtResult.Text = "以下のデータが不正です。" & System.Environment.NewLine & cls60saleValidater.ResultString
+            txtResult.Text = "以下のデータが不正です。" & System.Environment.NewLine & panelsValidater.ResultString
         End If
 
     End Sub

@@ -245,7 +245,7 @@ Public Class ucPolygon
             _RowDatasY.Add(DataGridView1.SelectedCells(0).RowIndex, "")
         End If
 
-        If DataGridView1.SelectedCells(0).ColumnIndex = 0 Then
+        If DataGridView1.SelectedCells(0).ColumnIndex = CNST_COLNO_X Then
             _RowDatasX(DataGridView1.SelectedCells(0).RowIndex) = _DataGridText.Text
         Else
             _RowDatasY(DataGridView1.SelectedCells(0).RowIndex) = _DataGridText.Text

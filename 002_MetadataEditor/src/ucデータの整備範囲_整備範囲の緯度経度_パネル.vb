@@ -76,25 +76,25 @@ Public Class ucデータの整備範囲_整備範囲の緯度経度_パネル
         ' Arguments go east, west, north, south, matching the signature order.
         tFrm.Initialize(Me.ucEast.txtText.Text, ucWest.txtText.Text, ucNorth.txtText.Text, ucSouth.txtText.Text)
         If tFrm.ShowDialog = DialogResult.OK Then
-            ' A value of -9999 is skipped, so that box keeps its current text.
-            If tFrm.Do_E <> -9999 Then
+            ' A value of CNST_NG_VALUE is skipped, so that box keeps its current text.
+            If tFrm.Do_E <> ucDoFunByo.CNST_NG_VALUE Then
                 ' Keep the text change between setStartValue and setEndValue when a recordClass is
                 ' attached.
                 If ucEast.recordClass IsNot Nothing Then ucEast.recordClass.setStartValue(CType(ucEast, Control))
                 ucEast.txtText.Text = tFrm.Do_E.ToString
                 If ucEast.recordClass IsNot Nothing Then ucEast.recordClass.setEndValue(CType(ucEast, Control))
             End If
-            If tFrm.Do_W <> -9999 Then
+            If tFrm.Do_W <> ucDoFunByo.CNST_NG_VALUE Then
                 If ucWest.recordClass IsNot Nothing Then ucWest.recordClass.setStartValue(CType(ucWest, Control))
                 ucWest.txtText.Text = tFrm.Do_W.ToString
                 If ucWest.recordClass IsNot Nothing Then ucWest.recordClass.setEndValue(CType(ucWest, Control))
             End If
-            If tFrm.Do_N <> -9999 Then
+            If tFrm.Do_N <> ucDoFunByo.CNST_NG_VALUE Then
                 If ucNorth.recordClass IsNot Nothing Then ucNorth.recordClass.setStartValue(CType(ucNorth, Control))
                 ucNorth.txtText.Text = tFrm.Do_N.ToString
                 If ucNorth.recordClass IsNot Nothing Then ucNorth.recordClass.setEndValue(CType(ucNorth, Control))
             End If
-            If tFrm.Do_S <> -9999 Then
+            If tFrm.Do_S <> ucDoFunByo.CNST_NG_VALUE Then
                 If ucSouth.recordClass IsNot Nothing Then ucSouth.recordClass.setStartValue(CType(ucSouth, Control))
                 ucSouth.txtText.Text = tFrm.Do_S.ToString
                 If ucSouth.recordClass IsNot Nothing Then ucSouth.recordClass.setEndValue(CType(ucSouth, Control))

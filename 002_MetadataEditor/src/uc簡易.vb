@@ -35,9 +35,9 @@ Public Class uc簡易
         ' The dialog is seeded with the four current texts in east, west, north, south order.
         frm.Initialize(Me.ucEast.txtText.Text, Me.ucWest.txtText.Text, Me.ucNorth.txtText.Text, Me.ucSouth.txtText.Text)
         If frm.ShowDialog = DialogResult.OK Then
-            ' The dialog reports -9999 for a bound it did not set, so that bound keeps its current
+            ' The dialog reports CNST_NG_VALUE for a bound it did not set, so that bound keeps its current
             ' text.
-            If frm.Do_E <> -9999 Then
+            If frm.Do_E <> ucDoFunByo.CNST_NG_VALUE Then
                 If ucEast.recordClass IsNot Nothing Then
                     ' setStartValue runs before the text changes and setEndValue runs after it, so
                     ' recordClass sees the value on both sides of the edit; keep that order. When
@@ -49,7 +49,7 @@ Public Class uc簡易
                     ucEast.recordClass.setEndValue(CType(ucEast, Control))
                 End If
             End If
-            If frm.Do_W <> -9999 Then
+            If frm.Do_W <> ucDoFunByo.CNST_NG_VALUE Then
                 If ucWest.recordClass IsNot Nothing Then
                     ucWest.recordClass.setStartValue(CType(ucWest, Control))
                 End If
@@ -58,7 +58,7 @@ Public Class uc簡易
                     ucWest.recordClass.setEndValue(CType(ucWest, Control))
                 End If
             End If
-            If frm.Do_N <> -9999 Then
+            If frm.Do_N <> ucDoFunByo.CNST_NG_VALUE Then
                 If ucNorth.recordClass IsNot Nothing Then
                     ucNorth.recordClass.setStartValue(CType(ucNorth, Control))
                 End If
@@ -67,7 +67,7 @@ Public Class uc簡易
                     ucNorth.recordClass.setEndValue(CType(ucNorth, Control))
                 End If
             End If
-            If frm.Do_S <> -9999 Then
+            If frm.Do_S <> ucDoFunByo.CNST_NG_VALUE Then
                 If ucSouth.recordClass IsNot Nothing Then
                     ucSouth.recordClass.setStartValue(CType(ucSouth, Control))
                 End If
